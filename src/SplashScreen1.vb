@@ -1,0 +1,9 @@
+''' <summary>
+''' Shown by My.Application while Form3, the main form, loads.
+''' </summary>
+Public NotInheritable Class SplashScreen1
+    Private Sub SplashScreen1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ApplicationTitle.Text = My.Application.Info.Title
+        Version.Text = "Version " & My.Application.Info.Version.ToString()
+    End Sub
+End Class
