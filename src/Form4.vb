@@ -34,6 +34,10 @@ Public Class Form4
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+        If Not IsNumeric(TextBox1.Text) Then
+            MsgBox("Enter the exam's length in minutes.")
+            Exit Sub
+        End If
         'convert minutes to seconds 
         tottime = TextBox1.Text * 60
         'create multiplier

@@ -56,8 +56,8 @@ Public Class Form5
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
         ' if on the last question,
         If cont = Form3.overcount Then
-            ' enable the inputs to be over 0 and less than the max mark, else error handle.
-            If TextBox1.Text >= 0 And TextBox1.Text <= ListBox2.Items(cont - 1) Then
+            ' enable the inputs to be a number over 0 and less than the max mark, else error handle.
+            If IsNumeric(TextBox1.Text) AndAlso TextBox1.Text >= 0 AndAlso TextBox1.Text <= ListBox2.Items(cont - 1) Then
                 ListBox3.Items.Add(TextBox1.Text)
                 ' work out the percentage correct
                 ineeda = ((TextBox1.Text / ListBox2.Items(cont - 1)) * 100)
@@ -76,7 +76,7 @@ Public Class Form5
             End If
         Else
             ' Same steps as the last-question branch; change both together.
-            If TextBox1.Text >= 0 And TextBox1.Text <= ListBox2.Items(cont - 1) Then
+            If IsNumeric(TextBox1.Text) AndAlso TextBox1.Text >= 0 AndAlso TextBox1.Text <= ListBox2.Items(cont - 1) Then
                 ListBox3.Items.Add(TextBox1.Text)
                 ' For example, 3 of 4 marks gives 75.
                 ineeda = ((TextBox1.Text / ListBox2.Items(cont - 1)) * 100)

@@ -23,6 +23,23 @@ Public Class StepsTests
         Return list.Items.Cast(Of Object)().ToArray()
     End Function
 
+    ' Presses the button and closes the message that it shows, as a user pressing OK would; tells
+    ' whether a message was shown.
+    Private Shared Function ClickAnsweringMessage(button As Windows.Forms.Button) As Boolean
+        Dim shown = False
+        Using answer As New Windows.Forms.Timer With {.Interval = 100}
+            AddHandler answer.Tick, Sub()
+                                        For Each dialog In Windows.Forms.Application.OpenForms.Cast(Of Windows.Forms.Form)().Where(Function(f) f.Modal).ToArray()
+                                            shown = True
+                                            dialog.Close()
+                                        Next
+                                    End Sub
+            answer.Start()
+            button.PerformClick()
+        End Using
+        Return shown
+    End Function
+
     ' Step 1: question 1a of 2 marks and 1b of 4.
     Private Sub AddQuestions()
         Forms.Form3.Show()
@@ -76,7 +93,13 @@ Public Class StepsTests
 
     <Fact>
     Public Sub Step2SpreadsExamSecondsOverMarks()
-        SetExamLength()
+        AddQuestions()
+        Forms.Form3.Button1.PerformClick()
+        ' the placeholder, left in the box, is refused
+        Assert.True(ClickAnsweringMessage(Forms.Form4.Button1))
+        Assert.Empty(Points("Timeallow"))
+        Forms.Form4.TextBox1.Text = "60"
+        Forms.Form4.Button1.PerformClick()
         Assert.Equal({"1a=1200", "1b=2400"}, Points("Timeallow"))
         Assert.False(Forms.Form3.Visible)
         Assert.False(Forms.Form4.Visible)
@@ -104,9 +127,14 @@ Public Class StepsTests
     <Fact>
     Public Sub Step4PlotsTimeLostToErrorsAndOffersFinaliseAfterTheLastQuestion()
         EnterTimes()
+        ' an emptied box is refused, on a middle question and on the last
+        Forms.Form5.TextBox1.Text = ""
+        Assert.True(ClickAnsweringMessage(Forms.Form5.Button2))
         Forms.Form5.TextBox1.Text = "2"
         Forms.Form5.Button2.PerformClick()
         Assert.False(Forms.Form5.Button1.Visible)
+        Forms.Form5.TextBox1.Text = ""
+        Assert.True(ClickAnsweringMessage(Forms.Form5.Button2))
         Forms.Form5.TextBox1.Text = "2"
         Forms.Form5.Button2.PerformClick()
         Assert.Equal(New Object() {100D, 50D}, Rows(Forms.Form5.ListBox4))
