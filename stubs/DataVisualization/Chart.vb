@@ -169,8 +169,7 @@ Namespace System.Windows.Forms.DataVisualization.Charting
                     Using fill As New SolidBrush(SeriesColor(Series.IndexOf(columns(c))))
                         For Each p In columns(c).Points
                             Dim barLeft = x(p) - CSng(slot * 0.3) + c * barWidth
-                            Dim barHeight = CSng(p.YValue / highest * plot.Height)
-                            g.FillRectangle(fill, barLeft, plot.Bottom - barHeight, barWidth, barHeight)
+                            g.FillRectangle(fill, barLeft, y(p.YValue), barWidth, plot.Bottom - y(p.YValue))
                         Next
                     End Using
                 Next
