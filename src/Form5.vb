@@ -7,8 +7,8 @@ Public Class Form5
     ''' The 1-based number of the question being entered; list rows are read at cont - 1.
     ''' </summary>
     Dim cont As Integer = 1
-    Dim ineeda As Decimal
-    Public uneeda As Decimal
+    Dim percentcorrect As Decimal
+    Public timelost As Decimal
 
     Private Sub Form5_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         
@@ -60,13 +60,13 @@ Public Class Form5
             If IsNumeric(TextBox1.Text) AndAlso TextBox1.Text >= 0 AndAlso TextBox1.Text <= ListBox2.Items(cont - 1) Then
                 ListBox3.Items.Add(TextBox1.Text)
                 ' work out the percentage correct
-                ineeda = ((TextBox1.Text / ListBox2.Items(cont - 1)) * 100)
-                ListBox4.Items.Add(ineeda)
+                percentcorrect = ((TextBox1.Text / ListBox2.Items(cont - 1)) * 100)
+                ListBox4.Items.Add(percentcorrect)
                 ' calculate the total increase in time to be added for this question to the main graph
                 ' here to find it, this is the D3 from the 'analysis spreadsheet.
-                uneeda = (((100 - ineeda) / 100) * Form2.ListBox2.Items(cont - 1))
+                timelost = (((100 - percentcorrect) / 100) * Form2.ListBox2.Items(cont - 1))
                 ' add to graph
-                Form1.Chart1.Series("Error").Points.AddXY(ListBox1.Items(cont - 1), uneeda)
+                Form1.Chart1.Series("Error").Points.AddXY(ListBox1.Items(cont - 1), timelost)
                 Button1.Enabled = True
                 Button1.Visible = True
                 Button2.Enabled = False
@@ -79,12 +79,12 @@ Public Class Form5
             If IsNumeric(TextBox1.Text) AndAlso TextBox1.Text >= 0 AndAlso TextBox1.Text <= ListBox2.Items(cont - 1) Then
                 ListBox3.Items.Add(TextBox1.Text)
                 ' For example, 3 of 4 marks gives 75.
-                ineeda = ((TextBox1.Text / ListBox2.Items(cont - 1)) * 100)
-                ListBox4.Items.Add(ineeda)
+                percentcorrect = ((TextBox1.Text / ListBox2.Items(cont - 1)) * 100)
+                ListBox4.Items.Add(percentcorrect)
                 ' The share of this question's Form2.ListBox2 value that was lost: at 75% and 120,
                 ' this is 25% of 120 = 30.
-                uneeda = (((100 - ineeda) / 100) * Form2.ListBox2.Items(cont - 1))
-                Form1.Chart1.Series("Error").Points.AddXY(ListBox1.Items(cont - 1), uneeda)
+                timelost = (((100 - percentcorrect) / 100) * Form2.ListBox2.Items(cont - 1))
+                Form1.Chart1.Series("Error").Points.AddXY(ListBox1.Items(cont - 1), timelost)
                 cont = cont + 1
             Else
                 MsgBox("impossible, Try again wank stain")
