@@ -9,9 +9,9 @@ Public Class Form4
     ''' Seconds per mark. For example, 60 minutes is 3600 s, and over a totscore of 120 that is 30,
     ''' so a 4-mark question gets 120 s.
     ''' </summary>
-    Public totplus As Decimal
-    Public u_text As String
-    Public u_numb As Decimal
+    Public secondspermark As Decimal
+    Public question As String
+    Public allowance As Decimal
 
     Private Sub TextBox1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles TextBox1.Click
         TextBox1.Text = ""
@@ -41,18 +41,18 @@ Public Class Form4
         'convert minutes to seconds 
         tottime = TextBox1.Text * 60
         'create multiplier
-        totplus = tottime / Form3.totscore
+        secondspermark = tottime / Form3.totscore
         'progress through list of questions and add automatic time allowance.
         Form3.memcount = 0
         ' ListBox1 and ListBox2 are read at the same index, so both need overcount rows in
         ' matching order.
         While Form3.memcount < Form3.overcount
             'select content of the list box sequentially
-            u_text = CStr(Form3.ListBox1.Items(Form3.memcount))
+            question = CStr(Form3.ListBox1.Items(Form3.memcount))
             'select content of the list box sequentially, and multiply by multiplier
-            u_numb = CDec(Form3.ListBox2.Items(Form3.memcount) * totplus)
+            allowance = CDec(Form3.ListBox2.Items(Form3.memcount) * secondspermark)
             '(add text and number directly to the chart, in the correct x,y co-ordinates (think graph)
-            Form1.Chart1.Series("Timeallow").Points.AddXY(u_text, u_numb)
+            Form1.Chart1.Series("Timeallow").Points.AddXY(question, allowance)
             'after all the previous works, add one to the variable memcount.
             Form3.memcount = Form3.memcount + 1
         End While
