@@ -48,9 +48,9 @@ Public Class Form4
         ' matching order.
         While Form3.memcount < Form3.overcount
             'select content of the list box sequentially
-            question = CStr(Form3.ListBox1.Items(Form3.memcount))
+            question = Form3.ListBox1.Items(Form3.memcount)
             'select content of the list box sequentially, and multiply by multiplier
-            allowance = CDec(Form3.ListBox2.Items(Form3.memcount) * secondspermark)
+            allowance = Form3.ListBox2.Items(Form3.memcount) * secondspermark
             '(add text and number directly to the chart, in the correct x,y co-ordinates (think graph)
             Form1.Chart1.Series("Timeallow").Points.AddXY(question, allowance)
             'after all the previous works, add one to the variable memcount.
