@@ -19,10 +19,10 @@ Public Class Form4
     End Sub
 
     ''' <summary>
-    ''' Lets through only backspace (8) and the digits 0-9 (48-57).
+    ''' Lets through only backspace and the digits 0-9 (48-57).
     ''' </summary>
     Private Sub TextBox1_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles TextBox1.KeyPress
-        If Asc(e.KeyChar) <> 8 Then
+        If e.KeyChar <> ControlChars.Back Then
             If Asc(e.KeyChar) < 48 Or Asc(e.KeyChar) > 57 Then
                 e.Handled = True
             End If
